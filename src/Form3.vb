@@ -68,6 +68,8 @@ Public Class Form3
         ' the even one. For example, 60 games now and 82 last season give 81.25 + 82 = 163.25,
         ' which becomes 163. Every per-game rate below divides by this total.
         minTotal = CInt(txtParties.Text) * MinutesPerPeriod + CInt(txtParties2.Text)
+        ' AHL counts are read unweighted from the current season alone, so its games are too.
+        If RdAHL.Checked Then minTotal = CInt(txtParties.Text)
         ' Every rate below divides by minTotal, so this stops before any label is written.
         If minTotal = 0 Then
             MsgBox("Coté un joueur sur 0 parties?....tssss")
