@@ -16,14 +16,14 @@ Public Class Form3
     End Function
 
     ''' <summary>
-    ''' A positive value with any fraction goes up to the next integer, so 4.2 gives 5. A whole
-    ''' value is returned unchanged.
+    ''' A value with any fraction goes up to the next integer, so 4.2 gives 5 and −3.5 gives −3. A
+    ''' whole value is returned unchanged.
     ''' </summary>
     Public Function fRoundUp(ByVal num As Single) As Integer
-        If (num - Fix(num)) <> 0 Then
+        If (num - Fix(num)) > 0 Then
             Return Fix(num) + 1
         Else
-            Return num
+            Return Fix(num)
         End If
     End Function
 
@@ -308,7 +308,7 @@ Public Class Form3
         End Select
         'Read Durabilité
         If RdReg.Checked Then
-            If minTotal >= 159 Then
+            If minTotal >= 147 Then
                 LabelDU.Text = 99
             Else
                 ' For example, 100 weighted games give 99 − 47 × 0.55 = 73.15, shown as 73. The
@@ -319,7 +319,7 @@ Public Class Form3
                 LabelDU.Text = 25
             End If
         ElseIf RdNR.Checked Then
-            If minTotal >= 82 Then
+            If minTotal >= 75 Then
                 LabelDU.Text = 89
             Else
                 ' For example, 50 gives 89 − 25 × 0.42 = 78.5, and CInt rounds that to even,
@@ -825,6 +825,7 @@ Public Class Form3
     Private Sub Button3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button3.Click
         RadioButton1.Checked = False
         RadioButton2.Checked = False
+        RadioButton3.Checked = False
         labelfg.Text = 0
         LabelPA.Text = 0
         LabelSC.Text = 0
@@ -861,6 +862,7 @@ Public Class Form3
         txtPartiesC.Text = 0
         txtNbFO.Text = 0
         txtFights.Text = 0
+        txtFights2.Text = 0
         txtBS.Text = 0
         txtBS2.Text = 0
         txtDiff.Text = 0

@@ -74,6 +74,10 @@ Friend Module FormDriver
         Return message
     End Function
 
+    Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
+
     ''' <summary>The 14 rating labels, in the order of the Cotes line.</summary>
     Function Ratings(ByVal main As Form3) As String
         Return String.Join(" ", {main.LabelCK, main.labelfg, main.LabelDI, main.LabelST, main.LabelEN, main.LabelDU, main.LabelPH,
