@@ -2,6 +2,9 @@ Imports System.Reflection
 Imports System.Runtime.ExceptionServices
 Imports System.Threading
 
+' The forms share one display and one list of open forms, so the tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Drives the program's forms from the tests. Each test runs on a new STA thread: My.Forms keeps its
 ''' default instances per thread, so every test starts on new forms, as the program does.
