@@ -820,6 +820,8 @@ Public Class Form3
         ' height.
         txtTaille.SelectedItem = "6.0"
 
+        ' The welcome window stands in front of this main form at start.
+        Form2.Show(Me)
     End Sub
 
     Private Sub Button3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button3.Click

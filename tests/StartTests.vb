@@ -15,4 +15,13 @@ Public Class StartTests
             If Not program.HasExited Then program.Kill()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub WelcomeStandsInFrontOfTheMainForm()
+        OnUiThread(Sub()
+                       Dim main = StartMain()
+                       Assert.True(My.MyProject.Forms.Form2.Visible)
+                       Assert.Same(main, My.MyProject.Forms.Form2.Owner)
+                   End Sub)
+    End Sub
 End Class
