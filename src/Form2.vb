@@ -3,6 +3,7 @@ Public Class Form2
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Form3 is the main form, and closing it ends the program, so this form is hidden rather
         ' than closed.
+        Form3.RdReg.Checked = True
         Form3.Visible = True
         Me.Visible = False
     End Sub
@@ -14,6 +15,7 @@ Public Class Form2
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Me.Visible = False
+        Form3.RdNR.Checked = True
         Form3.Visible = True
     End Sub
 

@@ -30,4 +30,16 @@ Public Class NavigationTests
                        Assert.False(FormNamed(owner).Visible)
                    End Sub)
     End Sub
+
+    <Theory>
+    <InlineData("Button1", "RdNR", "Régulier")>
+    <InlineData("Button2", "RdReg", "Non-Régulier")>
+    Public Sub WelcomeButtonChoosesTheMode(ByVal button As String, ByVal before As String, ByVal mode As String)
+        OnUiThread(Sub()
+                       Dim main = StartMain()
+                       Fill(main, before)
+                       ClickOn("Form2", button)
+                       Assert.Equal(mode, main.Text)
+                   End Sub)
+    End Sub
 End Class
