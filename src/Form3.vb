@@ -494,7 +494,7 @@ Public Class Form3
             shotOnNetTotal = CInt(txtSOG.Text) + CInt(txtSOG2.Text)
             shotonetNum = (shotOnNet / 2)
             shotonetNum2 = shotOnNetTotal
-            If shotOnNetTotal <> 0 Then
+            If shotOnNet <> 0 Then
                 ' Half the success percentage. For example, 4 goals on 10 attempts add 20. PS is
                 ' then 35 + 5 + 20 + 4 = 64.
                 tendenzeNum2 = ((shotOnNetTotal / shotOnNet * 100) / 2)
@@ -743,6 +743,9 @@ Public Class Form3
         Else
             If CInt(txtMinSH.Text) = 0 Then
                 f = 0
+            ElseIf StationPlayerTeam = 0 Then
+                MsgBox("Vous devez choisir une équipe")
+                Exit Sub
             Else
                 ' txtMinSH holds PK seconds per game (minutes × 60 + seconds), taken as a
                 ' percentage of the team figure set from cbTeam2. When the PK time is 0, pkPart
