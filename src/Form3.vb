@@ -794,11 +794,13 @@ Public Class Form3
             ' is captured too.
             graph.CopyFromScreen(bounds.X, bounds.Y, 0, 0, bounds.Size, CopyPixelOperation.SourceCopy)
 
+            graph.Dispose()
+            If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
             PictureBox1.Image = screenshot
 
             Dim savefo As New Windows.Forms.SaveFileDialog
 
-            ' Any error from the dialog or the save is caught here with no message shown.
+            ' Any error from the dialog or the save is caught here and its message shown.
             Try
                 With savefo
                     .Title = "Save File"
@@ -811,8 +813,9 @@ Public Class Form3
                     End If
                 End With
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
+            savefo.Dispose()
 
         End If
 
@@ -1032,6 +1035,8 @@ Public Class Form3
         graph = Graphics.FromImage(screenshot)
         graph.CopyFromScreen(bounds.X, bounds.Y, 0, 0, bounds.Size, CopyPixelOperation.SourceCopy)
 
+        graph.Dispose()
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
         PictureBox1.Image = screenshot
 
         Dim savefo As New Windows.Forms.SaveFileDialog
@@ -1048,8 +1053,9 @@ Public Class Form3
                 End If
             End With
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
+        savefo.Dispose()
     End Sub
     Private Sub delay(ByVal delayPeriod As Long)
         Dim t As Long
