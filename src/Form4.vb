@@ -1,10 +1,6 @@
 Public Class Form4
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Form3.Visible = True : Me.Visible = False
-    End Sub
-
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, Button2.Click
         ' Hide instead of close so this default instance can be shown again.
         Form3.Visible = True : Me.Visible = False
     End Sub
