@@ -3,7 +3,7 @@ Public Class Form3
     ''' <summary>
     ''' Base weight in lbs for strength, and the weight Effacer resets to.
     ''' </summary>
-    Private Const Interval As Integer = 200
+    Private Const BaseWeight As Integer = 200
 
     Dim sPosition As String
 
@@ -45,7 +45,7 @@ Public Class Form3
     'Calculer Cote
     Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim d, m, g, p, h, i, j, CRD, DRD, u, n, w, f, ND, pkPart As Decimal
-        Dim MinutesPerPeriod As Decimal
+        Dim CurrentSeasonWeight As Decimal
         Dim c, tendenzeNum2 As Decimal
         Dim StationAJoueur, StationPlayerTeam, AgeFact, tendenzeNum As Integer
         Dim PhysSC, PhysPA, PhysPH, PhysDF, PhysST, PhysFG As Integer
@@ -54,7 +54,7 @@ Public Class Form3
         ' Weight applied to every current-season count before the previous season is added. Games,
         ' goals, passes, PIM, hits, ice time, fights, +/-, blocked shots and SH goals all use it,
         ' so their per-game rates share one base.
-        MinutesPerPeriod = 1.354167
+        CurrentSeasonWeight = 1.354167
         'icetime
         txtMin.Text = nudMin.Value * CInt(txtParties.Text) + (nudSec.Value * CInt(txtParties.Text) * 100 / 60 / 100)
         ' Total minutes: minutes per game × games, plus seconds per game × games / 60. For
@@ -67,7 +67,7 @@ Public Class Form3
         ' The assignment to an Integer rounds to the nearest whole number, and an exact .5 goes to
         ' the even one. For example, 60 games now and 82 last season give 81.25 + 82 = 163.25,
         ' which becomes 163. Every per-game rate below divides by this total.
-        minTotal = CInt(txtParties.Text) * MinutesPerPeriod + CInt(txtParties2.Text)
+        minTotal = CInt(txtParties.Text) * CurrentSeasonWeight + CInt(txtParties2.Text)
         ' AHL counts are read unweighted from the current season alone, so its games are too.
         If RdAHL.Checked Then minTotal = CInt(txtParties.Text)
         ' Every rate below divides by minTotal, so this stops before any label is written.
@@ -123,17 +123,17 @@ Public Class Form3
             'pim
             h = CInt(txtPIM.Text)
         Else
-            d = (CInt(txtButs.Text) * MinutesPerPeriod) + CInt(txtButs2.Text)
-            m = (CInt(txtPasses.Text) * MinutesPerPeriod) + CInt(txtPasses2.Text)
+            d = (CInt(txtButs.Text) * CurrentSeasonWeight) + CInt(txtButs2.Text)
+            m = (CInt(txtPasses.Text) * CurrentSeasonWeight) + CInt(txtPasses2.Text)
             p = d + m
-            h = (CInt(txtPIM.Text) * MinutesPerPeriod) + CInt(txtPIM2.Text)
+            h = (CInt(txtPIM.Text) * CurrentSeasonWeight) + CInt(txtPIM2.Text)
         End If
 
         g = txtFO.Text
         'hits
-        StationAJoueur = (CInt(txtHits.Text) * MinutesPerPeriod) + CInt(txtHits2.Text)
+        StationAJoueur = (CInt(txtHits.Text) * CurrentSeasonWeight) + CInt(txtHits2.Text)
         'icetime par partie
-        i = (CInt(txtMin.Text) * MinutesPerPeriod) + CInt(txtMin2.Text)
+        i = (CInt(txtMin.Text) * CurrentSeasonWeight) + CInt(txtMin2.Text)
         ' Average ice time per weighted game, built with the same weight and total as minTotal.
         i = i / (minTotal)
         PhysST = 62
@@ -518,7 +518,7 @@ Public Class Form3
             ' Each fight removes 5 PIM (weighted for the current season) before the penalty rate
             ' is taken, so fights do not lower DI. For example, 60 PIM left over 100 weighted
             ' games gives 99 − 13.2, shown as 86. The floor is 25.
-            h = h - (CInt(txtFights.Text) * (5 * MinutesPerPeriod)) - (CInt(txtFights2.Text) * 5)
+            h = h - (CInt(txtFights.Text) * (5 * CurrentSeasonWeight)) - (CInt(txtFights2.Text) * 5)
             LabelDI.Text = CInt(99 - ((h / minTotal) * 22))
         End If
 
@@ -555,7 +555,7 @@ Public Class Form3
 
 
         Dim pTmp1, pTmp2 As Integer
-        pTmp1 = CInt(txtPoids.Text) - Interval
+        pTmp1 = CInt(txtPoids.Text) - BaseWeight
         pTmp1 = fArrondiePoids(pTmp1) * 3
 
 
@@ -611,7 +611,7 @@ Public Class Form3
         Else
             ' Weighted fights per game scaled by 1.4 × 147. The result is rounded when assigned to
             ' the Integer.
-            PhysFG = PhysFG + ((CInt(txtFights.Text) * MinutesPerPeriod) + CInt(txtFights2.Text)) * 1.4 / (minTotal) * 147
+            PhysFG = PhysFG + ((CInt(txtFights.Text) * CurrentSeasonWeight) + CInt(txtFights2.Text)) * 1.4 / (minTotal) * 147
         End If
         ' Strength also feeds FG. For example, ST 77 adds 19.25, rounded on assignment.
         PhysFG = PhysFG + CDec(CDec(PhysST / 10) * 2.5)
@@ -757,16 +757,16 @@ Public Class Form3
                     pkPart = (f * 0.33)
                 End If
             End If
-            ND = ((CInt(txtSHP.Text) * MinutesPerPeriod) + CInt(txtSHP2.Text)) / 2
+            ND = ((CInt(txtSHP.Text) * CurrentSeasonWeight) + CInt(txtSHP2.Text)) / 2
             'diff
-            d = (CInt(txtDiff.Text) * MinutesPerPeriod) + CInt(txtDiff2.Text)
+            d = (CInt(txtDiff.Text) * CurrentSeasonWeight) + CInt(txtDiff2.Text)
             d = d / 10
             ' The weighted +/- is divided by 10, then both team adjustments are added. The one
             ' from cbTeam2 is scaled by 65/82.
             d = d + CRD + ((DRD * 65) / 82)
 
             'blocked shots
-            u = (CInt(txtBS.Text) * MinutesPerPeriod) + CInt(txtBS2.Text)
+            u = (CInt(txtBS.Text) * CurrentSeasonWeight) + CInt(txtBS2.Text)
             ' Blocked shots per weighted game, times 3.5.
             u = (u / (minTotal)) * 3.5
 
@@ -863,7 +863,7 @@ Public Class Form3
         txtButs2.Text = 0
         txtButs.Text = 0
         txtPartiesP.Text = 0
-        txtPoids.Text = Interval
+        txtPoids.Text = BaseWeight
         txtFO.Text = 0
         txtHits2.Text = 0
         txtHits.Text = 0
@@ -1059,7 +1059,7 @@ Public Class Form3
     End Sub
     Private Sub delay(ByVal delayPeriod As Long)
         Dim t As Long
-        For t = 0 To delayPeriod Step Interval
+        For t = 0 To delayPeriod Step 200
         Next t
     End Sub
 
