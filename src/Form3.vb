@@ -47,7 +47,7 @@ Public Class Form3
         Dim d, m, g, p, h, i, j, CRD, DRD, u, n, w, f, ND, pkPart As Decimal
         Dim CurrentSeasonWeight As Decimal
         Dim c, tendenzeNum2 As Decimal
-        Dim StationAJoueur, StationPlayerTeam, AgeFact, tendenzeNum As Integer
+        Dim checking, teamPKSeconds, AgeFact, tendenzeNum As Integer
         Dim PhysSC, PhysPA, PhysPH, PhysDF, PhysST, PhysFG As Integer
         Dim FacteurRegularite, p1 As Decimal
         Dim sPosition As String
@@ -131,7 +131,7 @@ Public Class Form3
 
         g = txtFO.Text
         'hits
-        StationAJoueur = (CInt(txtHits.Text) * CurrentSeasonWeight) + CInt(txtHits2.Text)
+        checking = (CInt(txtHits.Text) * CurrentSeasonWeight) + CInt(txtHits2.Text)
         'icetime par partie
         i = (CInt(txtMin.Text) * CurrentSeasonWeight) + CInt(txtMin2.Text)
         ' Average ice time per weighted game, built with the same weight and total as minTotal.
@@ -213,98 +213,98 @@ Public Class Form3
                 CRD = 25 / 100
         End Select
 
-        ' DRD feeds the +/- step, and StationPlayerTeam is the base for the PK percentage.
+        ' DRD feeds the +/- step, and teamPKSeconds is the base for the PK percentage.
         Select Case cbTeam2.Text
             Case "ANA"
                 DRD = -5 / 10
-                StationPlayerTeam = 335
+                teamPKSeconds = 335
             Case "BOS"
                 DRD = -5 / 10
-                StationPlayerTeam = 351
+                teamPKSeconds = 351
             Case "BUF"
                 DRD = 25 / 100
-                StationPlayerTeam = 350
+                teamPKSeconds = 350
             Case "CGY"
                 DRD = 75 / 100
-                StationPlayerTeam = 308
+                teamPKSeconds = 308
             Case "CAR"
                 DRD = 5 / 10
-                StationPlayerTeam = 309
+                teamPKSeconds = 309
             Case "CHI"
                 DRD = -125 / 100
-                StationPlayerTeam = 299
+                teamPKSeconds = 299
             Case "COL"
                 DRD = 5 / 10
-                StationPlayerTeam = 379
+                teamPKSeconds = 379
             Case "CBJ"
                 DRD = 0 / 100
-                StationPlayerTeam = 303
+                teamPKSeconds = 303
             Case "DAL"
                 DRD = 25 / 100
-                StationPlayerTeam = 360
+                teamPKSeconds = 360
             Case "DET"
                 DRD = 0 / 100
-                StationPlayerTeam = 330
+                teamPKSeconds = 330
             Case "EDM"
                 DRD = 5 / 10
-                StationPlayerTeam = 369
+                teamPKSeconds = 369
             Case "FLA"
                 DRD = 1
-                StationPlayerTeam = 320
+                teamPKSeconds = 320
             Case "LAK"
                 DRD = -25 / 100
-                StationPlayerTeam = 324
+                teamPKSeconds = 324
             Case "MIN"
                 DRD = 25 / 100
-                StationPlayerTeam = 285
+                teamPKSeconds = 285
             Case "MTL"
                 DRD = -25 / 100
-                StationPlayerTeam = 339
+                teamPKSeconds = 339
             Case "NSH"
                 DRD = 5 / 10
-                StationPlayerTeam = 285
+                teamPKSeconds = 285
             Case "NJD"
                 DRD = 5 / 10
-                StationPlayerTeam = 333
+                teamPKSeconds = 333
             Case "NYI"
                 DRD = 25 / 100
-                StationPlayerTeam = 284
+                teamPKSeconds = 284
             Case "NYR"
                 DRD = -5 / 10
-                StationPlayerTeam = 299
+                teamPKSeconds = 299
             Case "OTT"
                 DRD = 0
-                StationPlayerTeam = 354
+                teamPKSeconds = 354
             Case "PHI"
                 DRD = 5 / 10
-                StationPlayerTeam = 378
+                teamPKSeconds = 378
             Case "PHX"
                 DRD = 0 / 100
-                StationPlayerTeam = 336
+                teamPKSeconds = 336
             Case "PIT"
                 DRD = -1
-                StationPlayerTeam = 331
+                teamPKSeconds = 331
             Case "SJS"
                 DRD = 25 / 100
-                StationPlayerTeam = 294
+                teamPKSeconds = 294
             Case "STL"
                 DRD = 0
-                StationPlayerTeam = 319
+                teamPKSeconds = 319
             Case "TBL"
                 DRD = 25 / 100
-                StationPlayerTeam = 318
+                teamPKSeconds = 318
             Case "TOR"
                 DRD = 0
-                StationPlayerTeam = 335
+                teamPKSeconds = 335
             Case "VAN"
                 DRD = 0
-                StationPlayerTeam = 350
+                teamPKSeconds = 350
             Case "WSH"
                 DRD = 0
-                StationPlayerTeam = 331
+                teamPKSeconds = 331
             Case "WPG"
                 DRD = 25 / 100
-                StationPlayerTeam = 274
+                teamPKSeconds = 274
         End Select
         'Read Durabilité
         If RdReg.Checked Then
@@ -365,17 +365,17 @@ Public Class Form3
         End If
 
         If RdAHL.Checked Then
-            StationAJoueur = 40 + (h / minTotal) * 18
+            checking = 40 + (h / minTotal) * 18
         Else
             ' 50 plus 15 per hit per weighted game, capped at 99. The AHL line above uses PIM
             ' instead of hits and has no cap.
-            StationAJoueur = 50 + (StationAJoueur / minTotal) * 15
-            If StationAJoueur > 99 Then
-                StationAJoueur = 99
+            checking = 50 + (checking / minTotal) * 15
+            If checking > 99 Then
+                checking = 99
             End If
         End If
 
-        LabelCK.Text = StationAJoueur
+        LabelCK.Text = checking
 
         AgeFact = 25
         ' Each 20 career season games and each 10 career playoff games add one point. For example,
@@ -743,14 +743,14 @@ Public Class Form3
         Else
             If CInt(txtMinSH.Text) = 0 Then
                 f = 0
-            ElseIf StationPlayerTeam = 0 Then
+            ElseIf teamPKSeconds = 0 Then
                 MsgBox("Vous devez choisir une équipe")
                 Exit Sub
             Else
                 ' txtMinSH holds PK seconds per game (minutes × 60 + seconds), taken as a
                 ' percentage of the team figure set from cbTeam2. When the PK time is 0, pkPart
                 ' keeps its starting value of 0.
-                f = (CInt(txtMinSH.Text) / StationPlayerTeam * 100)
+                f = (CInt(txtMinSH.Text) / teamPKSeconds * 100)
                 If sPosition = "a" Then
                     pkPart = (f * 0.41)
                 Else
