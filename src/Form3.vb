@@ -46,8 +46,8 @@ Public Class Form3
     Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim d, m, g, p, h, i, j, CRD, DRD, u, n, w, f, ND, pkPart As Decimal
         Dim CurrentSeasonWeight As Decimal
-        Dim c, tendenzeNum2 As Decimal
-        Dim checking, teamPKSeconds, AgeFact, tendenzeNum As Integer
+        Dim c, shootoutBonus As Decimal
+        Dim checking, teamPKSeconds, AgeFact, dfBonus As Integer
         Dim PhysSC, PhysPA, PhysPH, PhysDF, PhysST, PhysFG As Integer
         Dim FacteurRegularite, p1 As Decimal
         Dim sPosition As String
@@ -487,26 +487,25 @@ Public Class Form3
         If RdAHL.Checked Then
             LabelPS.Text = 30
         Else
-            'shotonets
-            Dim shotOnNet, shotOnNetTotal As Integer
-            Dim shotonetNum, shotonetNum2 As Decimal
-            shotOnNet = CInt(txtSOA.Text) + CInt(txtSOA2.Text)
-            shotOnNetTotal = CInt(txtSOG.Text) + CInt(txtSOG2.Text)
-            shotonetNum = (shotOnNet / 2)
-            shotonetNum2 = shotOnNetTotal
-            If shotOnNet <> 0 Then
+            'shootout
+            Dim shootoutAttempts, shootoutGoals As Integer
+            Dim halfAttempts As Decimal
+            shootoutAttempts = CInt(txtSOA.Text) + CInt(txtSOA2.Text)
+            shootoutGoals = CInt(txtSOG.Text) + CInt(txtSOG2.Text)
+            halfAttempts = (shootoutAttempts / 2)
+            If shootoutAttempts <> 0 Then
                 ' Half the success percentage. For example, 4 goals on 10 attempts add 20. PS is
                 ' then 35 + 5 + 20 + 4 = 64.
-                tendenzeNum2 = ((shotOnNetTotal / shotOnNet * 100) / 2)
+                shootoutBonus = ((shootoutGoals / shootoutAttempts * 100) / 2)
 
             Else
-                tendenzeNum2 = 0
+                shootoutBonus = 0
             End If
 
-            If shotOnNet < 4 Then
+            If shootoutAttempts < 4 Then
                 LabelPS.Text = 35
             Else
-                LabelPS.Text = CInt(35 + shotonetNum + tendenzeNum2 + shotonetNum2)
+                LabelPS.Text = CInt(35 + halfAttempts + shootoutBonus + shootoutGoals)
             End If
         End If
 
@@ -772,11 +771,11 @@ Public Class Form3
 
             ' The sum of the PK share, +/-, blocked shots and SH goals is rounded up. When
             ' minTotal is under 20, it is replaced by a flat 5.
-            tendenzeNum = fRoundUp(pkPart + d + u + ND)
+            dfBonus = fRoundUp(pkPart + d + u + ND)
             If minTotal < 20 Then
-                tendenzeNum = 5
+                dfBonus = 5
             End If
-            LabelDF.Text = PhysDF + tendenzeNum
+            LabelDF.Text = PhysDF + dfBonus
 
         End If
         ' FInallement on comoile ce calvaire...
