@@ -47,7 +47,7 @@ Public Class Form3
         Dim d, m, g, p, h, i, j, CRD, DRD, u, n, w, f, ND, pkPart As Decimal
         Dim CurrentSeasonWeight As Decimal
         Dim c, shootoutBonus As Decimal
-        Dim checking, teamPKSeconds, AgeFact, dfBonus As Integer
+        Dim checking, teamPKSeconds, experience, dfBonus As Integer
         Dim PhysSC, PhysPA, PhysPH, PhysDF, PhysST, PhysFG As Integer
         Dim FacteurRegularite, p1 As Decimal
         Dim sPosition As String
@@ -377,23 +377,23 @@ Public Class Form3
 
         LabelCK.Text = checking
 
-        AgeFact = 25
+        experience = 25
         ' Each 20 career season games and each 10 career playoff games add one point. For example,
         ' 400 and 50 give 25 + 20 + 5 = 50.
-        AgeFact = AgeFact + CInt(txtPartiesC.Text / 20 + txtPartiesP.Text / 10)
-        If AgeFact > 99 Then
-            AgeFact = 99
+        experience = experience + CInt(txtPartiesC.Text / 20 + txtPartiesP.Text / 10)
+        If experience > 99 Then
+            experience = 99
         End If
 
-        LabelEX.Text = AgeFact
+        LabelEX.Text = experience
         If rdbCapitaine.Checked Then
             ' The captain bonus is 15 and the assistant bonus is 8. For example, EX 50 gives 12 +
             ' 28.57 = 40.57, shown as 41; a captain gets 56.
-            LabelLD.Text = CInt(12 + AgeFact / 1.75 + 15)
+            LabelLD.Text = CInt(12 + experience / 1.75 + 15)
         ElseIf rdbAssistant.Checked Then
-            LabelLD.Text = CInt(12 + AgeFact / 1.75 + 8)
+            LabelLD.Text = CInt(12 + experience / 1.75 + 8)
         Else
-            LabelLD.Text = CInt(12 + AgeFact / 1.75)
+            LabelLD.Text = CInt(12 + experience / 1.75)
         End If
         If CInt(LabelLD.Text) > 99 Then
             LabelLD.Text = 99
@@ -553,53 +553,53 @@ Public Class Form3
         End If
 
 
-        Dim pTmp1, pTmp2 As Integer
-        pTmp1 = CInt(txtPoids.Text) - BaseWeight
-        pTmp1 = fArrondiePoids(pTmp1) * 3
+        Dim weightBonus, heightBonus As Integer
+        weightBonus = CInt(txtPoids.Text) - BaseWeight
+        ' Fix truncates toward zero, so every full 5 lbs from the base counts. A partial step
+        ' counts for nothing on either side: 196 lbs gives −0.8, which becomes 0.
+        weightBonus = fArrondiePoids(weightBonus) * 3
 
 
         ' Heights are matched as text, so "5.10" and "5.11" are distinct items. Any text not
-        ' listed leaves pTmp2 at 0. Each step is 3 points from 6.0.
+        ' listed leaves heightBonus at 0. Each step is 3 points from 6.0.
         Select Case txtTaille.Text
             Case "5.5"
-                pTmp2 = -21
+                heightBonus = -21
             Case "5.6"
-                pTmp2 = -18
-            ' Fix truncates toward zero, so every full 5 lbs from the base counts. A partial step
-            ' counts for nothing on either side: 196 lbs gives −0.8, which becomes 0.
+                heightBonus = -18
             Case "5.7"
-                pTmp2 = -15
+                heightBonus = -15
             Case "5.8"
-                pTmp2 = -12
+                heightBonus = -12
             Case "5.9"
-                pTmp2 = -9
+                heightBonus = -9
             Case "5.10"
-                pTmp2 = -6
+                heightBonus = -6
             Case "5.11"
-                pTmp2 = -3
+                heightBonus = -3
             Case "6.0"
-                pTmp2 = 0
+                heightBonus = 0
             Case "6.1"
-                pTmp2 = 3
+                heightBonus = 3
             Case "6.2"
-                pTmp2 = 6
+                heightBonus = 6
             Case "6.3"
-                pTmp2 = 9
+                heightBonus = 9
             Case "6.4"
-                pTmp2 = 12
+                heightBonus = 12
             Case "6.5"
-                pTmp2 = 15
+                heightBonus = 15
             Case "6.6"
-                pTmp2 = 18
+                heightBonus = 18
             Case "6.7"
-                pTmp2 = 21
+                heightBonus = 21
             Case "6.8"
-                pTmp2 = 24
+                heightBonus = 24
             Case "6.9"
-                pTmp2 = 27
+                heightBonus = 27
         End Select
         ' For example, 215 lbs at 6.2 gives 62 + 9 + 6 = 77. There is a cap of 99 but no floor.
-        PhysST = PhysST + pTmp1 + pTmp2
+        PhysST = PhysST + weightBonus + heightBonus
         'print
         If PhysST > 99 Then PhysST = 99
         LabelST.Text = PhysST
