@@ -5,8 +5,6 @@ Public Class Form3
     ''' </summary>
     Private Const BaseWeight As Integer = 200
 
-    Dim sPosition As String
-
     ''' <summary>
     ''' Returns the number of full 5-lb steps, truncated toward zero.
     ''' </summary>
@@ -896,7 +894,7 @@ Public Class Form3
     ''' is checked, but only the handler of the newly checked button switches the field set, so it
     ''' switches once per change.
     ''' </summary>
-    Private Sub RadioButton5_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RdNR.CheckedChanged
+    Private Sub RdNR_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RdNR.CheckedChanged
         If RdNR.Checked Then
             BackColor = Color.WhiteSmoke
             Me.Text = "Non-Régulier"
