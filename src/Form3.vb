@@ -779,42 +779,7 @@ Public Class Form3
         ' FInallement on comoile ce calvaire...
         txtCote.Text = LabelCK.Text & " " & labelfg.Text & " " & LabelDI.Text & " " & LabelST.Text & " " & LabelEN.Text & " " & LabelDU.Text & " " & LabelPH.Text & " " & LabelFO.Text & " " & LabelPA.Text & " " & LabelSC.Text & " " & LabelDF.Text & " " & LabelPS.Text & " " & LabelEX.Text & " " & LabelLD.Text
 
-        If rdSCOn.Checked = True Then
-            Dim bounds As Rectangle
-            Dim screenshot As System.Drawing.Bitmap
-            Dim graph As Graphics
-            bounds = Me.Bounds
-
-            screenshot = New System.Drawing.Bitmap(bounds.Width, bounds.Height, Imaging.PixelFormat.Format32bppArgb)
-            graph = Graphics.FromImage(screenshot)
-            ' Copies the screen pixels inside the form's bounds, so any window on top of the form
-            ' is captured too.
-            graph.CopyFromScreen(bounds.X, bounds.Y, 0, 0, bounds.Size, CopyPixelOperation.SourceCopy)
-
-            graph.Dispose()
-            If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose()
-            PictureBox1.Image = screenshot
-
-            Dim savefo As New Windows.Forms.SaveFileDialog
-
-            ' Any error from the dialog or the save is caught here and its message shown.
-            Try
-                With savefo
-                    .Title = "Save File"
-                    .FileName = "*.bmp"
-                    .Filter = "Bitmap |*.bmp"
-
-
-                    If (.ShowDialog() = System.Windows.Forms.DialogResult.OK) Then
-                        PictureBox1.Image.Save(.FileName, Imaging.ImageFormat.Bmp)
-                    End If
-                End With
-            Catch ex As Exception
-                MsgBox(ex.Message)
-            End Try
-            savefo.Dispose()
-
-        End If
+        If rdSCOn.Checked = True Then Button1_Click_1(sender, e)
 
     End Sub
 
@@ -1030,6 +995,8 @@ Public Class Form3
 
         screenshot = New System.Drawing.Bitmap(bounds.Width, bounds.Height, Imaging.PixelFormat.Format32bppArgb)
         graph = Graphics.FromImage(screenshot)
+        ' Copies the screen pixels inside the form's bounds, so any window on top of the form
+        ' is captured too.
         graph.CopyFromScreen(bounds.X, bounds.Y, 0, 0, bounds.Size, CopyPixelOperation.SourceCopy)
 
         graph.Dispose()
@@ -1038,6 +1005,7 @@ Public Class Form3
 
         Dim savefo As New Windows.Forms.SaveFileDialog
 
+        ' Any error from the dialog or the save is caught here and its message shown.
         Try
             With savefo
                 .Title = "Save File"
